@@ -31,6 +31,8 @@ Partial Class Form1
         Me.FirmaTableAdapter = New chart.Database1DataSet1TableAdapters.firmaTableAdapter()
         Me.TableAdapterManager = New chart.Database1DataSet1TableAdapters.TableAdapterManager()
         Me.DaneTableAdapter = New chart.Database1DataSet1TableAdapters.daneTableAdapter()
+        Me.FirmaBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.FirmaBindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
         Me.FirmaDataGridView = New System.Windows.Forms.DataGridView()
         Me.DaneBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.DaneDataGridView = New System.Windows.Forms.DataGridView()
@@ -42,6 +44,8 @@ Partial Class Form1
         Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
         CType(Me.Database1DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.FirmaBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FirmaBindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.FirmaBindingNavigator.SuspendLayout()
         CType(Me.FirmaDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DaneBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DaneDataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -73,6 +77,22 @@ Partial Class Form1
         '
         Me.DaneTableAdapter.ClearBeforeFill = True
         '
+        'FirmaBindingNavigator
+        '
+        Me.FirmaBindingNavigator.BindingSource = Me.FirmaBindingSource
+        Me.FirmaBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FirmaBindingNavigatorSaveItem})
+        Me.FirmaBindingNavigator.Location = New System.Drawing.Point(0, 0)
+        Me.FirmaBindingNavigator.Name = "FirmaBindingNavigator"
+        Me.FirmaBindingNavigator.Size = New System.Drawing.Size(796, 25)
+        Me.FirmaBindingNavigator.TabIndex = 0
+        Me.FirmaBindingNavigator.Text = "BindingNavigator1"
+        '
+        'FirmaBindingNavigatorSaveItem
+        '
+        Me.FirmaBindingNavigatorSaveItem.Name = "FirmaBindingNavigatorSaveItem"
+        Me.FirmaBindingNavigatorSaveItem.Size = New System.Drawing.Size(65, 22)
+        Me.FirmaBindingNavigatorSaveItem.Text = "Save Data"
+        '
         'FirmaDataGridView
         '
         Me.FirmaDataGridView.AllowUserToAddRows = False
@@ -89,8 +109,9 @@ Partial Class Form1
         '
         'DaneBindingSource
         '
-        Me.DaneBindingSource.DataMember = "firma_dane"
+        'DataSource first: Mono drops a DataMember that its not yet initialized DataSource does not show.
         Me.DaneBindingSource.DataSource = Me.FirmaBindingSource
+        Me.DaneBindingSource.DataMember = "firma_dane"
         '
         'DaneDataGridView
         '
@@ -167,15 +188,20 @@ Partial Class Form1
         Me.Controls.Add(Me.Chart1)
         Me.Controls.Add(Me.DaneDataGridView)
         Me.Controls.Add(Me.FirmaDataGridView)
+        Me.Controls.Add(Me.FirmaBindingNavigator)
         Me.Name = "Form1"
         Me.Text = "Form1"
         CType(Me.Database1DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FirmaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FirmaBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.FirmaBindingNavigator.ResumeLayout(False)
+        Me.FirmaBindingNavigator.PerformLayout()
         CType(Me.FirmaDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DaneBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DaneDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Chart1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
     Friend WithEvents Database1DataSet1 As chart.Database1DataSet1
@@ -183,6 +209,8 @@ Partial Class Form1
     Friend WithEvents FirmaTableAdapter As chart.Database1DataSet1TableAdapters.firmaTableAdapter
     Friend WithEvents TableAdapterManager As chart.Database1DataSet1TableAdapters.TableAdapterManager
     Friend WithEvents DaneTableAdapter As chart.Database1DataSet1TableAdapters.daneTableAdapter
+    Friend WithEvents FirmaBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents FirmaBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents FirmaDataGridView As System.Windows.Forms.DataGridView
     Friend WithEvents DaneBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DaneDataGridView As System.Windows.Forms.DataGridView

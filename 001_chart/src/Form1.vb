@@ -3,10 +3,11 @@ Imports System.ComponentModel
 
 Public Class Form1
 
-    Private Sub FirmaBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FirmaBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirmaBindingNavigatorSaveItem.Click
         Me.Validate()
-        ' Commit the row still being edited first, or UpdateAll will not save it.
+        ' Commit the rows still being edited first, or UpdateAll will not save them.
         Me.FirmaBindingSource.EndEdit()
+        Me.DaneBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Database1DataSet1)
 
     End Sub
@@ -21,6 +22,10 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DaneTableAdapter.Fill(Me.Database1DataSet1.dane)
         Me.FirmaTableAdapter.Fill(Me.Database1DataSet1.firma)
+        ' Mono's DataGridView finds its columns' fields only when it is bound, and the sales list has
+        ' no fields until a company is loaded: bind the sales grid again now.
+        Me.DaneDataGridView.DataSource = Nothing
+        Me.DaneDataGridView.DataSource = Me.DaneBindingSource
 
     End Sub
 

@@ -158,8 +158,8 @@ Namespace zdjeciawbaziedanych.Database1DataSet1TableAdapters
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@p8", Global.System.Data.SqlDbType.Image, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "zdjecie", Global.System.Data.DataRowVersion.Current, Nothing))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlServerCe.SqlCeCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [Pracownicy] SET [Imie] = @p1, [Nazwisko] = @p2, [Wiek] = @p3, [Data_uroz"& _ 
-                "denia] = @p4, [Data_przyjęcia] = @p5, [Stanowisko] = @p6, [Opis] = @p7, [zdjecie"& _ 
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [Pracownicy] SET [Imie] = @p1, [Nazwisko] = @p2, [Wiek] = @p3, [Data_uro"& _ 
+                "dzenia] = @p4, [Data_przyjęcia] = @p5, [Stanowisko] = @p6, [Opis] = @p7, [zdjecie"& _ 
                 "] = @p8 WHERE (([Id] = @p9))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlServerCe.SqlCeParameter("@p1", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, true, CType(0,Byte), CType(0,Byte), "Imie", Global.System.Data.DataRowVersion.Current, Nothing))
