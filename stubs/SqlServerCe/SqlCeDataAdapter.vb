@@ -22,28 +22,33 @@ Namespace System.Data.SqlServerCe
             Return adapter
         End Function
 
-        Public Function Fill(ByVal dataTable As DataTable) As Integer
+        ' Runs one piece of work on a new SQLite adapter, then frees its commands' statements.
+        Private Function Run(ByVal work As Func(Of SqliteDataAdapter, Integer)) As Integer
             Using adapter As SqliteDataAdapter = Build()
-                Return adapter.Fill(dataTable)
+                Try
+                    Return work(adapter)
+                Finally
+                    For Each command As SqliteCommand In {adapter.SelectCommand, adapter.InsertCommand, adapter.UpdateCommand, adapter.DeleteCommand}
+                        command?.Dispose()
+                    Next
+                End Try
             End Using
+        End Function
+
+        Public Function Fill(ByVal dataTable As DataTable) As Integer
+            Return Run(Function(adapter) adapter.Fill(dataTable))
         End Function
 
         Public Function Update(ByVal dataTable As DataTable) As Integer
-            Using adapter As SqliteDataAdapter = Build()
-                Return adapter.Update(dataTable)
-            End Using
+            Return Run(Function(adapter) adapter.Update(dataTable))
         End Function
 
         Public Function Update(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
-            Using adapter As SqliteDataAdapter = Build()
-                Return adapter.Update(dataSet, srcTable)
-            End Using
+            Return Run(Function(adapter) adapter.Update(dataSet, srcTable))
         End Function
 
         Public Function Update(ByVal dataRows As DataRow()) As Integer
-            Using adapter As SqliteDataAdapter = Build()
-                Return adapter.Update(dataRows)
-            End Using
+            Return Run(Function(adapter) adapter.Update(dataRows))
         End Function
     End Class
 End Namespace
