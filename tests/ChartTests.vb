@@ -64,6 +64,15 @@ Public Class ChartTests
     End Sub
 
     <Fact>
+    Public Sub SaveWritesASalesFigureStillInItsCellEditor()
+        form.DaneDataGridView.CurrentCell = form.DaneDataGridView.Rows(1).Cells(2)
+        form.DaneDataGridView.BeginEdit(True)
+        form.DaneDataGridView.EditingControl.Text = "55"
+        form.FirmaBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(55L, SavedData().dane.FindByid(2).sprzedaz)
+    End Sub
+
+    <Fact>
     Public Sub LettersInSalesAreRefusedAndNothingIsSaved()
         Assert.Throws(Of ArgumentException)(Sub() CType(form.DaneBindingSource.Current, DataRowView)("sprzedaz") = "abc")
         form.FirmaBindingNavigatorSaveItem.PerformClick()

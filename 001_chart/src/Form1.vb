@@ -5,6 +5,9 @@ Public Class Form1
 
     Private Sub FirmaBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirmaBindingNavigatorSaveItem.Click
         Me.Validate()
+        ' Mono's Validate does not commit a cell still in its editor: end the grids' edits here.
+        Me.FirmaDataGridView.EndEdit()
+        Me.DaneDataGridView.EndEdit()
         ' Commit the rows still being edited first, or UpdateAll will not save them.
         Me.FirmaBindingSource.EndEdit()
         Me.DaneBindingSource.EndEdit()
